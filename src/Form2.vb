@@ -16,8 +16,10 @@ Public Class Form2
         ' The stored string is converted to Integer on assignment. A value outside 10 to 50, or a
         ' non-numeric one, throws here.
         trackspeed.Value = GetSetting(Application.ProductName, Application.ProductName, "speed", "20")
+        Label1.Text = Str(trackspeed.Value)
 
         trackflakes.Value = GetSetting(Application.ProductName, Application.ProductName, "flake", "1")
+        trackflakes_Scroll(sender, e)
     End Sub
 
     Private Sub trackspeed_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trackspeed.Scroll
